@@ -281,7 +281,7 @@ Partial Public Class Form1
             TextBox16.Text = 8
         End If
         If TextBox8.Text = "J" Then
-            TextBox3.Text = 9
+            TextBox16.Text = 9
 
         End If
         If TextBox8.Text = "K" Then
