@@ -853,9 +853,8 @@ Partial Public Class Form1
         If Label16.Text >= 17 Then Label14.Text = "Giờ Dậu"
         If Label16.Text >= 19 Then Label14.Text = "Giờ Tuất"
         If Label16.Text >= 21 Then Label14.Text = "Giờ Hợi"
-        ' Only hour 23 reaches this line. Hour 0 passes none of the tests, so Label14 keeps the
-        ' text it last showed.
-        If Label16.Text >= 23 Then Label14.Text = "Giờ Tý"
+        ' Giờ Tý spans hour 23 and hour 0; hour 0 passes none of the tests above.
+        If Label16.Text >= 23 OrElse Label16.Text < 1 Then Label14.Text = "Giờ Tý"
     End Sub
 
     ''' <summary>
