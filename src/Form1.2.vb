@@ -246,7 +246,7 @@ Partial Public Class Form1
         End If
         If TextBox3.Text = "06102007" Then
             'Thứ Bày ngày  06-10-2007 (26 thang 8 nam 2007)
-            Label8.Text = "THỨ BÀY " : Label7.Text = "Ngày 26/8/2007 ÂL    Ngày Quý Dậu"
+            Label8.Text = "THỨ BẢY " : Label7.Text = "Ngày 26/8/2007 ÂL    Ngày Quý Dậu"
             Label9.Text = "* Giờ Tốt : Dần, Thìn, Tỵ, Ngọ"
             Label10.Text = "* Tuổi Xung : Đinh Mẹo, Tân Mẹo"
             Label11.Text = "- Nên : Cúng Tế, Cầu Nguyện"
