@@ -141,7 +141,7 @@ Partial Public Class Form1
         If TextBox3.Text = "23092007" Then
             'Chủ Nhật ngày  23-9-2007 (13 thang 8 nam 2007)
             Label8.Text = "CHỦ NHẬT " : Label7.Text = "Ngày 13/8/2007 ÂL    Ngày Canh Thân"
-            Label9.Text = "* Giờ Tốt : Sửu, Mùi, Thìn, Tỵ, Mùi, Thân"
+            Label9.Text = "* Giờ Tốt : Sửu, Mẹo, Thìn, Tỵ, Mùi, Thân"
             Label10.Text = "* Tuổi Xung : Giáp Dần, Mậu Dần"
             Label11.Text = "- Nên : Vào Trường, Nhóm Bạn, Dời Chỗ"
             Label12.Text = "- Kỵ  : Lập Khoáng, Động Đất, Chôn Cột"
@@ -528,7 +528,7 @@ Partial Public Class Form1
             'Thứ Sáu ngày  09-11-2007 (30 thang 9 nam 2007)
             Label8.Text = "THỨ SÁU " : Label7.Text = "Ngày 30/9/2007 ÂL    Ngày Đinh Mùi"
             Label9.Text = "* Giờ Tốt : Tý, Ngọ, Thân, Dậu, Tuất, Hợi"
-            Label10.Text = "* Tuổi Xung : Taq6n Sửu, Kỷ Sửu"
+            Label10.Text = "* Tuổi Xung : Tân Sửu, Kỷ Sửu"
             Label11.Text = "- Nên : Cầu Phước, Cầu Tự, Trồng Trọt"
             Label12.Text = "- Kỵ  : Mở Kho, Đốt Lễ"
         End If
@@ -850,7 +850,7 @@ Partial Public Class Form1
             'Thứ Tư ngày  19-12-2007 (10 thang 11 nam 2007)
             Label8.Text = "THỨ TƯ " : Label7.Text = "Ngày 10/11/2007 ÂL    Ngày Đinh Hợi"
             Label9.Text = "* Giờ Tốt : Sửu, Thìn, Dậu, Tuất, Hợi"
-            Label10.Text = "* Tuổi Xung : Tân Tý, Quý Tý"
+            Label10.Text = "* Tuổi Xung : Tân Tỵ, Quý Tỵ"
             Label11.Text = "- Nên : Cúng Tế, Sữa Đường"
             Label12.Text = "- Kỵ  : Chôn Cất, Gả Cưới"
         End If
@@ -1095,7 +1095,7 @@ Partial Public Class Form1
         End If
         If TextBox3.Text = "18012008" Then
             'Thứ Sáu ngày  18-01-2008 (11 thang 12 nam 2007)
-            Label8.Text = "THỨ SÁU " : Label7.Text = "Ngày 11/12/2007 ÂL    Ngày Đinh Tý"
+            Label8.Text = "THỨ SÁU " : Label7.Text = "Ngày 11/12/2007 ÂL    Ngày Đinh Tỵ"
             Label9.Text = "* Giờ Tốt : Thìn, Ngọ, Mùi, Dậu"
             Label10.Text = "* Tuổi Xung : Tân Hợi, Quý Hợi"
             Label11.Text = "- Nên : Cầu Phước, Cầu Tự"
@@ -1243,7 +1243,7 @@ Partial Public Class Form1
             'Thứ Ba ngày  05-02-2008 (29 thang 12 nam 2007)
             Label8.Text = "THỨ BA " : Label7.Text = "Ngày 29/12/2007 ÂL    Ngày Ất Hợi"
             Label9.Text = "* Giờ Tốt : Tý, Sửu, Mẹo, Thìn, Thân"
-            Label10.Text = "* Tuổi Xung : Kỷ Tỵ, Tân Kỵ"
+            Label10.Text = "* Tuổi Xung : Kỷ Tỵ, Tân Tỵ"
             Label11.Text = "- Nên : Cúng Tế, Cầu Nguyện"
             Label12.Text = "- Kỵ  : Vào Đơn, Nhóm Bạn, Gả Cưới, Đi Xa"
         End If

@@ -554,7 +554,7 @@ Partial Public Class Form1
             Label8.Text = "THỨ BẢY"
             Label7.Text = "Ngày 29/6/2007 ÂL    Ngày Đinh Sửu"
             Label9.Text = "* Giờ Tốt : Tý, Dậu, Hợi  Nguyệt Hình"
-            Label10.Text = "* Tuổi Xung : Tân Mẹo, Kỷ Mẹo  Tuế Phá"
+            Label10.Text = "* Tuổi Xung : Tân Mùi, Kỷ Mùi  Tuế Phá"
             Label11.Text = "- Nên : Cúng Tế, Cầu Phước, Vào Đón"
             Label12.Text = "- Kỵ  : Ở Xa Về, Đi Xa"
         End If
@@ -620,7 +620,7 @@ Partial Public Class Form1
             Label8.Text = "THỨ BẢY"
             Label7.Text = "Ngày 06/7/2007 ÂL    Ngày Giáp Thân"
             Label9.Text = "* Giờ Tốt : Sửu, Dần, Tỵ, Ngọ, Mùi, Tuất"
-            Label10.Text = "* Tuổi Xung : Kỷ Hợi, Ất Hợi"
+            Label10.Text = "* Tuổi Xung : Mậu Dần, Bính Dần"
             Label11.Text = "- Nên : Mở Cửa Hàng, Thâu Người, Dựng Cột"
             Label12.Text = "- Kỵ  : Chôn Cất, Đi Xa"
         End If

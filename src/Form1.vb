@@ -199,7 +199,7 @@ Partial Public Class Form1
         Xem()
         Xem1()
         ' The whole of 2008 needs registration. An unregistered user is returned to 2007 with the
-        ' reading cleared.
+        ' reading cleared; day selection stays open only for a month below 10.
         If ComboBox3.Text = 2008 Then
             If TextBox5.Text = TextBox7.Text Then
                 Xem1()
@@ -210,7 +210,7 @@ Partial Public Class Form1
                 Label10.Text = ""
                 Label11.Text = ""
                 Label12.Text = ""
-                ComboBox1.Enabled = False
+                ComboBox1.Enabled = TextBox2.Text < 10
                 MsgBox("Phần mềm chưa đăng ký, nếu quý khách muốn có mã đăng ký, vui lòng nhắn tin vào số đt ( 0901234567 )")
             End If
         End If

@@ -20,6 +20,12 @@ Public Class DateTests
             Assert.Equal("* Tuổi Xung : Nhâm Tuất, Bính Tuất", form.Label10.Text)
             Assert.Equal("- Nên : Cúng Tế, Cầu Phước, Thâu Người ", form.Label11.Text)
             Assert.Equal("- Kỵ  : Lãnh Ruộng, Mở Của Hàng", form.Label12.Text)
+            ' The clashing years are those of the branch opposite the day's: Mùi for a Sửu day,
+            ' Dần for a Thân day.
+            form.ComboBox1.Text = "11"
+            Assert.Equal("* Tuổi Xung : Tân Mùi, Kỷ Mùi  Tuế Phá", form.Label10.Text)
+            form.ComboBox1.Text = "18"
+            Assert.Equal("* Tuổi Xung : Mậu Dần, Bính Dần", form.Label10.Text)
         End Using
     End Sub
 
@@ -31,6 +37,8 @@ Public Class DateTests
             Assert.Equal("THỨ BẢY ", form.Label8.Text)
             Assert.Equal("Ngày 05/8/2007 ÂL    Ngày Nhâm Tý", form.Label7.Text)
             Assert.Equal("- Kỵ  : Gả Cưới, Nhóm Bạn, Vào Đơn, Xây Dựng", form.Label12.Text)
+            form.ComboBox1.Text = "23"
+            Assert.Equal("* Giờ Tốt : Sửu, Mẹo, Thìn, Tỵ, Mùi, Thân", form.Label9.Text)
         End Using
     End Sub
 
@@ -64,6 +72,10 @@ Public Class DateTests
             Assert.Equal({Locked}, said)
             Assert.Equal("2007", form.ComboBox3.Text)
             Assert.Equal({"", "", "", "", ""}, {form.Label7.Text, form.Label9.Text, form.Label10.Text, form.Label11.Text, form.Label12.Text})
+            ' August 2007 is open, so its days stay selectable; a locked month keeps them shut.
+            Assert.True(form.ComboBox1.Enabled)
+            Messages(Sub() form.ComboBox2.Text = "10")
+            Assert.Equal({Locked}, Messages(Sub() form.ComboBox3.Text = "2008"))
             Assert.False(form.ComboBox1.Enabled)
         End Using
     End Sub
