@@ -440,11 +440,6 @@ Partial Public Class Form1
     End Sub
 
 #End Region
-    ''' <summary>
-    ''' Holds the current hour as text. Timer1_Tick assigns the Integer from Now.Hour, which becomes
-    ''' a String here with no leading zero: 7 gives "7", not "07".
-    ''' </summary>
-    Dim a As String
 
     ''' <summary>
     ''' Looks up the date typed in TextBox3 and fills Label7 to Label12. The key is the exact text
@@ -830,12 +825,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' TimeString gives the system time as "HH:mm:ss" on a 24-hour clock.
-        Dim sys As String = TimeString
-        Label13.Text = sys
-        a = Now.Hour
-        ' Label16 shows the raw hour, 0 to 23. The period tests below read it back from
-        ' Label16.Text rather than from Now.Hour.
-        Label16.Text = a
+        Label13.Text = TimeString
+        ' Label16 shows the raw hour, 0 to 23, with no leading zero: 7 gives "7", not "07". The
+        ' period tests below read it back from Label16.Text rather than from Now.Hour.
+        Label16.Text = Now.Hour
         ' Label16.Text is a String compared with an Integer, so VB converts the text to a number
         ' and the test is numeric: "9" >= 11 is false, unlike a text comparison. The tests run in
         ' ascending order, and each one that passes overwrites Label14, so the last threshold
